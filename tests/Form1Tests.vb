@@ -3,15 +3,14 @@
 Public Class Form1Tests
 
     ' Runs the given action from a WinForms Timer, inside whatever message loop comes next.
-    Private Shared Function Sonra(ByVal islem As Action) As Timer
+    Private Shared Sub Sonra(ByVal islem As Action)
         Dim zamanlayici As New Timer With {.Interval = 300}
         AddHandler zamanlayici.Tick, Sub()
                                          zamanlayici.Stop()
                                          islem()
                                      End Sub
         zamanlayici.Start()
-        Return zamanlayici
-    End Function
+    End Sub
 
     Private Shared Function Tikla(ByVal a As String, ByVal b As String, ByVal dugme As String) As Form1
         Dim form As New Form1()
@@ -69,15 +68,15 @@ Public Class Form1Tests
                       kutu.Close()
                   End If
               End Sub)
-        Dim form As New Form1()
-        form.Show()
-        form.Controls("txtSonuc").Text = "5"
-        form.Controls("txta").Text = "12"
-        form.Controls("txtb").Text = "0"
-        CType(form.Controls("btnBol"), Button).PerformClick()
-        Assert.Equal("Hata", baslik)
-        Assert.Equal("5", form.Controls("txtSonuc").Text)
-        form.Dispose()
+        Using form As New Form1()
+            form.Show()
+            form.Controls("txtSonuc").Text = "5"
+            form.Controls("txta").Text = "12"
+            form.Controls("txtb").Text = "0"
+            CType(form.Controls("btnBol"), Button).PerformClick()
+            Assert.Equal("Hata", baslik)
+            Assert.Equal("5", form.Controls("txtSonuc").Text)
+        End Using
     End Sub
 
     <Fact>
