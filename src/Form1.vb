@@ -3,6 +3,7 @@ Public Class Form1
 
     Private Sub btnTopla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTopla.Click
 
+        If Not SayilarGecerli() Then Exit Sub
         Dim islem As New islemler.islem(Convert.ToDouble(txta.Text), Convert.ToDouble(txtb.Text))
 
         islem.Topla()
@@ -12,6 +13,7 @@ Public Class Form1
 
     Private Sub btnCikar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCikar.Click
 
+        If Not SayilarGecerli() Then Exit Sub
         Dim islem As New islemler.islem
 
         islem.A = Convert.ToDouble(txta.Text)
@@ -23,6 +25,7 @@ Public Class Form1
 
     Private Sub btnCarp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCarp.Click
 
+        If Not SayilarGecerli() Then Exit Sub
         Dim islem As New islemler.islem
 
         islem.A = Convert.ToDouble(txta.Text)
@@ -34,9 +37,9 @@ Public Class Form1
 
     Private Sub btnBol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBol.Click
 
-        ' Only the exact text "0" is refused here. The test compares strings before any parsing,
-        ' so the message appears without the first box being read.
-        If txtb.Text <> "0" Then
+        If Not SayilarGecerli() Then Exit Sub
+        ' A second number that reads as zero, however it is written, is refused before dividing.
+        If Convert.ToDouble(txtb.Text) <> 0 Then
             Dim islem As New islemler.islem
 
             islem.A = Convert.ToDouble(txta.Text)
@@ -47,6 +50,13 @@ Public Class Form1
             MessageBox.Show("Lütfen 0 dan farklı bir sayı giriniz.", "Hata")
         End If
     End Sub
+
+    Private Function SayilarGecerli() As Boolean
+        Dim sayi As Double
+        If Double.TryParse(txta.Text, sayi) AndAlso Double.TryParse(txtb.Text, sayi) Then Return True
+        MessageBox.Show("Lütfen geçerli bir sayı giriniz.", "Hata")
+        Return False
+    End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         txta.Text = ""

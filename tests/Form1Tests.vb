@@ -58,8 +58,13 @@ Public Class Form1Tests
         Assert.Equal("4", Sonuc("12", "3", "btnBol"))
     End Sub
 
-    <Fact>
-    Public Sub BolByZeroShowsHataAndKeepsTheResult()
+    <Theory>
+    <InlineData("12", "0", "btnBol")>
+    <InlineData("abc", "3", "btnTopla")>
+    <InlineData("20", "", "btnCikar")>
+    <InlineData("", "7", "btnCarp")>
+    <InlineData("12", "x", "btnBol")>
+    Public Sub RefusedInputShowsHataAndKeepsTheResult(ByVal a As String, ByVal b As String, ByVal dugme As String)
         Dim baslik As String = Nothing
         Sonra(Sub()
                   Dim kutu = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) TypeOf f IsNot Form1)
@@ -71,9 +76,9 @@ Public Class Form1Tests
         Using form As New Form1()
             form.Show()
             form.Controls("txtSonuc").Text = "5"
-            form.Controls("txta").Text = "12"
-            form.Controls("txtb").Text = "0"
-            CType(form.Controls("btnBol"), Button).PerformClick()
+            form.Controls("txta").Text = a
+            form.Controls("txtb").Text = b
+            CType(form.Controls(dugme), Button).PerformClick()
             Assert.Equal("Hata", baslik)
             Assert.Equal("5", form.Controls("txtSonuc").Text)
         End Using
