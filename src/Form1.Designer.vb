@@ -32,7 +32,7 @@ Partial Class Form1
         Me.btnCikar = New System.Windows.Forms.Button()
         Me.btnCarp = New System.Windows.Forms.Button()
         Me.btnBol = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnTemizle = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'txta
@@ -120,21 +120,21 @@ Partial Class Form1
         Me.btnBol.Text = "/"
         Me.btnBol.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnTemizle
         '
-        Me.Button1.Location = New System.Drawing.Point(71, 116)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "Temizle"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnTemizle.Location = New System.Drawing.Point(71, 116)
+        Me.btnTemizle.Name = "btnTemizle"
+        Me.btnTemizle.Size = New System.Drawing.Size(75, 23)
+        Me.btnTemizle.TabIndex = 10
+        Me.btnTemizle.Text = "Temizle"
+        Me.btnTemizle.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(209, 151)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnTemizle)
         Me.Controls.Add(Me.btnBol)
         Me.Controls.Add(Me.btnCarp)
         Me.Controls.Add(Me.btnCikar)
@@ -162,6 +162,6 @@ Partial Class Form1
     Friend WithEvents btnCikar As System.Windows.Forms.Button
     Friend WithEvents btnCarp As System.Windows.Forms.Button
     Friend WithEvents btnBol As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnTemizle As System.Windows.Forms.Button
 
 End Class

@@ -58,7 +58,7 @@ Public Class Form1
         Return False
     End Function
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnTemizle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTemizle.Click
         txta.Text = ""
         txtb.Text = ""
         txtSonuc.Text = ""

@@ -87,7 +87,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub TemizleEmptiesAllThreeBoxes()
         Using form As Form1 = Tikla("12", "3", "btnTopla")
-            CType(form.Controls("Button1"), Button).PerformClick()
+            CType(form.Controls("btnTemizle"), Button).PerformClick()
             Assert.Equal("", form.Controls("txta").Text)
             Assert.Equal("", form.Controls("txtb").Text)
             Assert.Equal("", form.Controls("txtSonuc").Text)
